@@ -39,7 +39,7 @@ Public Class FrmPresentaCorsi
                         ' Tag and key are compared case-insensitively. A missing key gives a
                         ' default pair whose Value is Nothing, hence the Value check below.
                         Dim programma As KeyValuePair(Of String, String) = ListPrograms.FirstOrDefault(Function(k) k.Key.ToLower() = btn.Tag.ToString().ToLower())
-                        If programma.Value IsNot Nothing AndAlso IO.Path.Exists(programma.Value) Then
+                        If programma.Value IsNot Nothing AndAlso IO.File.Exists(programma.Value) Then
                             btn.Enabled = True
                             btn.ForeColor = Color.Black
                             btn.BackColor = Color.FromArgb(CType(255, Byte), CType(199, Byte), CType(149, Byte))
@@ -64,7 +64,7 @@ Public Class FrmPresentaCorsi
         ' Tag is compared to the key exactly here, unlike the case-insensitive match in
         ' AbilitaPulsanti.
         Dim programma As KeyValuePair(Of String, String) = ListPrograms.FirstOrDefault(Function(k) k.Key = btn.Tag)
-        If programma.Value IsNot Nothing AndAlso IO.Path.Exists(programma.Value) Then
+        If programma.Value IsNot Nothing AndAlso IO.File.Exists(programma.Value) Then
             RunProg(programma.Value)
         Else
             MessageBox.Show("Il programma non è al momento disponibile.", "File mancante o invalido", MessageBoxButtons.OK, MessageBoxIcon.Error)
