@@ -7,7 +7,7 @@ Public Class FrmIstruzioni
 
     Private Sub btntorna_Click(sender As Object, e As EventArgs) Handles BtnTorna.Click
         FrmPresentaCorsi.Show()
-        Me.Hide()
+        Me.Close()
     End Sub
 
     Private Sub Form_closing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
