@@ -2,7 +2,6 @@
 ''' Aiuto alla lettura: quando il puntatore si ferma su un controllo registrato, riproduce la sua clip vocale.
 ''' </summary>
 Public Class AudioManager
-    Private ReadOnly Ritardo As Integer
     Private ReadOnly Pausa As Integer
     Private WithEvents Attesa As New Timer()
     ' Riproduzione che partirà allo scadere del ritardo
@@ -14,7 +13,7 @@ Public Class AudioManager
     ''' <param name="ritardo">Millisecondi di sosta del puntatore prima che la clip parta.</param>
     ''' <param name="pausa">Millisecondi dopo l'inizio di una clip in cui non ne parte un'altra.</param>
     Public Sub New(ritardo As Integer, pausa As Integer)
-        Me.Ritardo = ritardo
+        Attesa.Interval = ritardo
         Me.Pausa = pausa
     End Sub
 
@@ -26,7 +25,6 @@ Public Class AudioManager
             Sub()
                 Attesa.Stop()
                 InAttesa = Sub() Riproduci(controllo, clip, ripeti)
-                Attesa.Interval = Ritardo
                 Attesa.Start()
             End Sub
         AddHandler controllo.MouseLeave,
