@@ -86,6 +86,15 @@ Module Aiuti
         End Try
     End Sub
 
+    ' Segue l'azione fino allo ShowDialog della finestra, senza attendere la finestra modale: disabilitata,
+    ' la finestra rifiuta subito di aprirsi come modale. Poi la mostra, come farebbe ShowDialog.
+    Sub ApriSenzaAttesa(finestra As Form, azione As Action)
+        finestra.Enabled = False
+        Assert.Throws(Of InvalidOperationException)(azione)
+        finestra.Enabled = True
+        finestra.Show()
+    End Sub
+
     ' Mostra la schermata dei corsi e attende la fine della ricerca in Load.
     Function SchermataCorsi() As FrmPresentaCorsi
         Dim corsi = Finestre.FrmPresentaCorsi

@@ -39,8 +39,6 @@ Public Class ProveFinestre
             End Sub)
     End Sub
 
-    ' Una finestra disabilitata non si apre come modale: ShowDialog rifiuta subito, e la prova
-    ' segue il clic fino a lì, senza attendere la finestra modale.
     <Fact>
     Public Sub ImmagineDelCorsoApreLaSuaPresentazione()
         SuThreadUI(
@@ -49,10 +47,7 @@ Public Class ProveFinestre
                 Dim presentazione = Finestre.FrmPresentazione1
                 Dim logoPrecedente As Image = Nothing
                 For Each scelta In {(corsi.PicLogoVolo, "VOLO SULLA SCOPA"), (corsi.PicLogoMente, "POTERI MENTALI")}
-                    presentazione.Enabled = False
-                    Assert.Throws(Of InvalidOperationException)(Sub() Solleva(scelta.Item1, "OnClick"))
-                    presentazione.Enabled = True
-                    presentazione.Show()
+                    ApriSenzaAttesa(presentazione, Sub() Solleva(scelta.Item1, "OnClick"))
                     Assert.Equal(scelta.Item2, presentazione.LblCorso.Text)
                     Assert.NotNull(presentazione.PicLogo.BackgroundImage)
                     Assert.NotSame(logoPrecedente, presentazione.PicLogo.BackgroundImage)
@@ -70,10 +65,7 @@ Public Class ProveFinestre
             Sub()
                 Dim corsi = SchermataCorsi()
                 Dim istruzioni = Finestre.FrmIstruzioni
-                istruzioni.Enabled = False
-                Assert.Throws(Of InvalidOperationException)(Sub() corsi.ToolStripMenuItem1.PerformClick())
-                istruzioni.Enabled = True
-                istruzioni.Show()
+                ApriSenzaAttesa(istruzioni, Sub() corsi.ToolStripMenuItem1.PerformClick())
                 Assert.Contains("CARTELLA", istruzioni.LblIstruzioni.Text)
 
                 istruzioni.BtnTorna.PerformClick()
