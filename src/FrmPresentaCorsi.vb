@@ -75,15 +75,16 @@ Public Class FrmPresentaCorsi
         Try
             ' Without UseShellExecute, which defaults to False here, the path must be an
             ' executable. Anything else throws and ends in the Catch below.
-            Dim proc As Process = Process.Start(file)
-            ' WaitForExit blocks the UI thread, so the launcher stays minimised and unresponsive
-            ' until the course closes. Its earlier window state is then restored.
-            If proc IsNot Nothing AndAlso AttendiUscita Then
-                Dim stato As FormWindowState = Me.WindowState
-                Me.WindowState = FormWindowState.Minimized
-                proc.WaitForExit()
-                Me.WindowState = stato
-            End If
+            Using proc As Process = Process.Start(file)
+                ' WaitForExit blocks the UI thread, so the launcher stays minimised and unresponsive
+                ' until the course closes. Its earlier window state is then restored.
+                If proc IsNot Nothing AndAlso AttendiUscita Then
+                    Dim stato As FormWindowState = Me.WindowState
+                    Me.WindowState = FormWindowState.Minimized
+                    proc.WaitForExit()
+                    Me.WindowState = stato
+                End If
+            End Using
 
         Catch ex As Exception
             MessageBox.Show("Il programma non è al momento disponibile." & vbNewLine & ex.Message, "Errore", MessageBoxButtons.OK, MessageBoxIcon.Error)
