@@ -42,7 +42,7 @@ Public Class FrmPresentaCorsi
                         If programma.Value IsNot Nothing AndAlso IO.File.Exists(programma.Value) Then
                             btn.Enabled = True
                             btn.ForeColor = Color.Black
-                            btn.BackColor = Color.FromArgb(CType(255, Byte), CType(199, Byte), CType(149, Byte))
+                            btn.BackColor = Color.FromArgb(255, 199, 149)
                             btn.Cursor = Cursors.Hand
                         Else
                             ' Unavailable buttons stay enabled, so a click still reaches
