@@ -13,7 +13,7 @@ Public Class FrmInizioAnno
     Private Sub Form_VisibleChanged(sender As Object, e As EventArgs) Handles Me.VisibleChanged
         Me.WindowState = LayoutManager.LastState
         ' Ripristina size e location solo se la finestra NON era massimizzata o minimizzata prima
-        If LayoutManager.LastState = FormWindowState.Normal AndAlso LayoutManager.LastState = FormWindowState.Normal Then
+        If LayoutManager.LastState = FormWindowState.Normal Then
             Me.Size = LayoutManager.LastSize
             If LayoutManager.HasLocation Then
                 ' Manual is needed, otherwise CenterScreen would override the restored Location

@@ -13,7 +13,7 @@ Public Class FrmPresentaCorsi
         Me.WindowState = LayoutManager.LastState
         ' A stored size and location are applied only in the normal state. A maximised window
         ' would ignore them.
-        If LayoutManager.LastState = FormWindowState.Normal AndAlso LayoutManager.LastState = FormWindowState.Normal Then
+        If LayoutManager.LastState = FormWindowState.Normal Then
             Me.Size = LayoutManager.LastSize
             If LayoutManager.HasLocation Then
                 ' Manual start position is needed, or the stored Location would be overridden by
