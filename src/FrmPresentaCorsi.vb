@@ -229,7 +229,7 @@ Public Class FrmPresentaCorsi
         Using dlg As New FolderBrowserDialog()
             If dlg.ShowDialog() = DialogResult.OK Then
                 ' The previous results are copied so a search that finds nothing can restore them.
-                Dim ar As New Dictionary(Of String, String)(ListPrograms)
+                Dim precedenti As New Dictionary(Of String, String)(ListPrograms)
                 Me.Cursor = Cursors.WaitCursor
                 ListPrograms.Clear()
                 ' The chosen folder is stored before the search starts. It is cleared again if
@@ -241,7 +241,7 @@ Public Class FrmPresentaCorsi
                 If ListPrograms.Count > 0 Then
                     AbilitaPulsanti(primoAvvio:=False)
                 Else
-                    ListPrograms = ar
+                    ListPrograms = precedenti
                     My.Settings.RootPath = ""
                     MessageBox.Show("Nessun programma trovato in " & vbNewLine & dlg.SelectedPath, "Attenzione", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 End If
