@@ -27,7 +27,7 @@ Partial Class FrmPresentaCorsi
         BtnMathMagic = New Button()
         LblInfo = New Label()
         MenuStrip1 = New MenuStrip()
-        ToolStripMenuItem1 = New ToolStripMenuItem()
+        ISTRUZIONIDUSOToolStripMenuItem = New ToolStripMenuItem()
         ATTIVAAIUTOLETTURAToolStripMenuItem = New ToolStripMenuItem()
         PROGETTOToolStripMenuItem = New ToolStripMenuItem()
         INFOPROGRAMMAToolStripMenuItem = New ToolStripMenuItem()
@@ -49,8 +49,8 @@ Partial Class FrmPresentaCorsi
         BtnPozioni = New Button()
         PicLogoPiante = New PictureBox()
         BtnVolo = New Button()
-        Button1 = New Button()
-        Button2 = New Button()
+        BtnCartella = New Button()
+        BtnReset = New Button()
         contenitore1.SuspendLayout()
         MenuStrip1.SuspendLayout()
         TableLayoutPanel1.SuspendLayout()
@@ -75,8 +75,8 @@ Partial Class FrmPresentaCorsi
         contenitore1.Controls.Add(LblInfo, 1, 1)
         contenitore1.Controls.Add(MenuStrip1, 0, 0)
         contenitore1.Controls.Add(TableLayoutPanel1, 1, 2)
-        contenitore1.Controls.Add(Button1, 0, 1)
-        contenitore1.Controls.Add(Button2, 2, 1)
+        contenitore1.Controls.Add(BtnCartella, 0, 1)
+        contenitore1.Controls.Add(BtnReset, 2, 1)
         contenitore1.Dock = DockStyle.Fill
         contenitore1.Location = New Point(0, 0)
         contenitore1.Name = "contenitore1"
@@ -124,20 +124,20 @@ Partial Class FrmPresentaCorsi
         MenuStrip1.BackColor = Color.FromArgb(CByte(192), CByte(64), CByte(0))
         contenitore1.SetColumnSpan(MenuStrip1, 3)
         MenuStrip1.ImageScalingSize = New Size(20, 20)
-        MenuStrip1.Items.AddRange(New ToolStripItem() {ToolStripMenuItem1, ATTIVAAIUTOLETTURAToolStripMenuItem, PROGETTOToolStripMenuItem, INFOPROGRAMMAToolStripMenuItem, ESCIToolStripMenuItem})
+        MenuStrip1.Items.AddRange(New ToolStripItem() {ISTRUZIONIDUSOToolStripMenuItem, ATTIVAAIUTOLETTURAToolStripMenuItem, PROGETTOToolStripMenuItem, INFOPROGRAMMAToolStripMenuItem, ESCIToolStripMenuItem})
         MenuStrip1.Location = New Point(0, 0)
         MenuStrip1.Name = "MenuStrip1"
         MenuStrip1.Size = New Size(1008, 24)
         MenuStrip1.TabIndex = 4
         MenuStrip1.Text = "MenuStrip1"
         ' 
-        ' ToolStripMenuItem1
+        ' ISTRUZIONIDUSOToolStripMenuItem
         ' 
-        ToolStripMenuItem1.Font = New Font("Arial", 9.75F, FontStyle.Bold, GraphicsUnit.Point, CByte(0))
-        ToolStripMenuItem1.ForeColor = Color.White
-        ToolStripMenuItem1.Name = "ToolStripMenuItem1"
-        ToolStripMenuItem1.Size = New Size(136, 20)
-        ToolStripMenuItem1.Text = "ISTRUZIONI D'USO"
+        ISTRUZIONIDUSOToolStripMenuItem.Font = New Font("Arial", 9.75F, FontStyle.Bold, GraphicsUnit.Point, CByte(0))
+        ISTRUZIONIDUSOToolStripMenuItem.ForeColor = Color.White
+        ISTRUZIONIDUSOToolStripMenuItem.Name = "ISTRUZIONIDUSOToolStripMenuItem"
+        ISTRUZIONIDUSOToolStripMenuItem.Size = New Size(136, 20)
+        ISTRUZIONIDUSOToolStripMenuItem.Text = "ISTRUZIONI D'USO"
         ' 
         ' ATTIVAAIUTOLETTURAToolStripMenuItem
         ' 
@@ -425,31 +425,31 @@ Partial Class FrmPresentaCorsi
         BtnVolo.Text = "Avvia il corso VOLO SULLA SCOPA"
         BtnVolo.UseVisualStyleBackColor = False
         ' 
-        ' Button1
+        ' BtnCartella
         ' 
-        Button1.BackColor = Color.PeachPuff
-        Button1.BackgroundImage = My.Resources.Resources.cartella
-        Button1.BackgroundImageLayout = ImageLayout.Zoom
-        Button1.Cursor = Cursors.Hand
-        Button1.Dock = DockStyle.Fill
-        Button1.Location = New Point(3, 27)
-        Button1.Name = "Button1"
-        Button1.Size = New Size(44, 57)
-        Button1.TabIndex = 18
-        Button1.UseVisualStyleBackColor = False
+        BtnCartella.BackColor = Color.PeachPuff
+        BtnCartella.BackgroundImage = My.Resources.Resources.cartella
+        BtnCartella.BackgroundImageLayout = ImageLayout.Zoom
+        BtnCartella.Cursor = Cursors.Hand
+        BtnCartella.Dock = DockStyle.Fill
+        BtnCartella.Location = New Point(3, 27)
+        BtnCartella.Name = "BtnCartella"
+        BtnCartella.Size = New Size(44, 57)
+        BtnCartella.TabIndex = 18
+        BtnCartella.UseVisualStyleBackColor = False
         ' 
-        ' Button2
+        ' BtnReset
         ' 
-        Button2.BackColor = Color.PeachPuff
-        Button2.BackgroundImage = My.Resources.Resources.reset
-        Button2.BackgroundImageLayout = ImageLayout.Zoom
-        Button2.Cursor = Cursors.Hand
-        Button2.Dock = DockStyle.Fill
-        Button2.Location = New Point(960, 27)
-        Button2.Name = "Button2"
-        Button2.Size = New Size(45, 57)
-        Button2.TabIndex = 19
-        Button2.UseVisualStyleBackColor = False
+        BtnReset.BackColor = Color.PeachPuff
+        BtnReset.BackgroundImage = My.Resources.Resources.reset
+        BtnReset.BackgroundImageLayout = ImageLayout.Zoom
+        BtnReset.Cursor = Cursors.Hand
+        BtnReset.Dock = DockStyle.Fill
+        BtnReset.Location = New Point(960, 27)
+        BtnReset.Name = "BtnReset"
+        BtnReset.Size = New Size(45, 57)
+        BtnReset.TabIndex = 19
+        BtnReset.UseVisualStyleBackColor = False
         ' 
         ' FrmPresentaCorsi
         ' 
@@ -506,8 +506,8 @@ Partial Class FrmPresentaCorsi
     Friend WithEvents BtnTeletrasporto As Button
     Friend WithEvents PicLogoMente As PictureBox
     Friend WithEvents BtnMathMagic As Button
-    Friend WithEvents Button1 As Button
-    Friend WithEvents Button2 As Button
+    Friend WithEvents BtnCartella As Button
+    Friend WithEvents BtnReset As Button
     Friend WithEvents INFOPROGRAMMAToolStripMenuItem As ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents ISTRUZIONIDUSOToolStripMenuItem As ToolStripMenuItem
 End Class

@@ -149,10 +149,10 @@ Public Class FrmPresentaCorsi
         End If
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+    Private Sub BtnCartella_Click(sender As Object, e As EventArgs) Handles BtnCartella.Click
         FindPath()
     End Sub
-    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+    Private Sub BtnReset_Click(sender As Object, e As EventArgs) Handles BtnReset.Click
         ResetPath()
     End Sub
 
@@ -191,7 +191,7 @@ Public Class FrmPresentaCorsi
 
     End Sub
 
-    Private Sub ToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem1.Click
+    Private Sub ISTRUZIONIDUSOToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ISTRUZIONIDUSOToolStripMenuItem.Click
         FrmIstruzioni.ShowDialog(Me)
     End Sub
 
@@ -219,8 +219,8 @@ Public Class FrmPresentaCorsi
         ' This runs only after the search completes. Until then the buttons keep their designer
         ' state.
         AbilitaPulsanti(primoAvvio:=False)
-        Tips.SetToolTip(Button1, "Cerca i programmi in un percorso specifico")
-        Tips.SetToolTip(Button2, "Azzera tutto e riparti con le impostazioni predefinite")
+        Tips.SetToolTip(BtnCartella, "Cerca i programmi in un percorso specifico")
+        Tips.SetToolTip(BtnReset, "Azzera tutto e riparti con le impostazioni predefinite")
         RegistraControlli()
 
     End Sub

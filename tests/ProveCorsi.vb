@@ -61,7 +61,7 @@ Public Class ProveCorsi
                 Dim corsi = SchermataCorsi()
                 Assert.Equal(Pesca, corsi.BtnVolo.BackColor)
 
-                corsi.Button2.PerformClick()
+                corsi.BtnReset.PerformClick()
                 Assert.True(Attendi(Function() corsi.BtnVolo.BackColor = Grigio))
                 Assert.Equal("", Impostazioni.RootPath)
                 Assert.Empty(Impostazioni.ListaPercorsiProgrammi)

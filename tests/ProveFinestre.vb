@@ -65,7 +65,7 @@ Public Class ProveFinestre
             Sub()
                 Dim corsi = SchermataCorsi()
                 Dim istruzioni = Finestre.FrmIstruzioni
-                ApriSenzaAttesa(istruzioni, Sub() corsi.ToolStripMenuItem1.PerformClick())
+                ApriSenzaAttesa(istruzioni, Sub() corsi.ISTRUZIONIDUSOToolStripMenuItem.PerformClick())
                 Assert.Contains("CARTELLA", istruzioni.LblIstruzioni.Text)
 
                 istruzioni.BtnTorna.PerformClick()
