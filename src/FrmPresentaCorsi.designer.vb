@@ -500,7 +500,6 @@ Partial Class FrmPresentaCorsi
     Friend WithEvents PicLogoFuturo As PictureBox
     Friend WithEvents BtnPiante As Button
     Friend WithEvents PicLogoTeletrasporto As PictureBox
-    Friend WithEvents PictureBox2 As PictureBox
     Friend WithEvents BtnFuturo As Button
     Friend WithEvents BtnMente As Button
     Friend WithEvents BtnTeletrasporto As Button
